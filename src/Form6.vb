@@ -25,13 +25,11 @@ Public Class Form6
         ' TrackBar1 starts at 1, so a higher value gives a shorter interval: value 1 gives 1000
         ' ms, value 5 gives 200 ms.
         timAnzeige.Interval = (1000 / Geschindigkeit)
-        ' Shows beta6 before the increment below, so the label trails the drawn latitude by one
-        ' degree.
-        Label2.Text = beta6
         Chart2.Series.Clear()
         ' Latitude cycles from 1 to 180; the tick after 180 draws 1 again.
         If beta6 = 180 Then beta6 = 0
         beta6 = beta6 + 1
+        Label2.Text = beta6
         For anztag = 0 To 360 'Anzahl der Tage pro Jahr
             anztag2 = anztag
             ' The day number is used directly as an angle, one degree per day; day 80 gives 0 and
@@ -99,7 +97,7 @@ Public Class Form6
         Chart2.ChartAreas(0).AxisX.LabelStyle.Font = New Font("Arial", 12)
 
 
-        Chart2.ChartAreas(0).AxisY.Title = "Uhrzeit SonnenAuf- bzw" & vbNewLine & "Untergang" & vbNewLine & "SonnenStunden" & vbNewLine & " Breitengrad= " & beta & " °"
+        Chart2.ChartAreas(0).AxisY.Title = "Uhrzeit SonnenAuf- bzw" & vbNewLine & "Untergang" & vbNewLine & "SonnenStunden" & vbNewLine & " Breitengrad= " & beta6 & " °"
         Chart2.ChartAreas(0).AxisY.TitleAlignment = StringAlignment.Far
         Chart2.ChartAreas(0).AxisY.LabelStyle.Font = New Font("Arial", 12)
 
