@@ -74,6 +74,7 @@ Public Class Form2
 
         ' Eine Rahmen um Haupt-Diagramm zeichnen
         Chart1.BorderColor = Color.Black                                                      ' Farbe des Rahmens 
+        Chart1.BorderDashStyle = DataVisualization.Charting.ChartDashStyle.Solid              ' Linienart des Rahmens
 
         ' definieren des X-Titels und Position
         Chart1.ChartAreas(0).AxisX.Title = "Anzahl Tage vom 1.1."                             ' Beschriftung X-Achse

@@ -88,6 +88,7 @@ Public Class Form3
 
         ' Einen Rahmen um das Hauptdiagramm zeichnen
         Chart1.BorderColor = Color.Black                                                      ' Farbe des Rahmens 
+        Chart1.BorderDashStyle = ChartDashStyle.Solid                                         ' Linienart des Rahmens
 
         ' definieren des X-Titels und Position
         Chart1.ChartAreas(0).AxisX.Title = "Anzahl Tage im Jahr vom 1.1."                     ' Beschriftung X-Achse

@@ -56,7 +56,7 @@ Module Module1
     Public ParisW As Single = 2.34
     Public ParisZ As Integer = 1
 
-    Public MadridN As Single = 49.43
+    Public MadridN As Single = 40.42
     Public MadridW As Single = -3.15
     Public MadridZ As Integer = 1
 

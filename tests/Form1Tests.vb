@@ -22,6 +22,14 @@ Public Class Form1Tests
                 Assert.Equal("Sonnenaufgang:   06:06 Uhr", menue.Label3.Text)
                 Assert.Equal("Sonnenuntergang: 18:06 Uhr", menue.Label4.Text)
 
+                ' Madrid (40.42°) on 20.06.2026: about 14.8 hours of daylight
+                menue.ComboBox1.SelectedIndex = 7
+                menue.DateTimePicker1.Value = New Date(2026, 6, 20)
+                menue.Button1.PerformClick()
+                Assert.Equal(14.83, sonneunter(170) - sonneauf(170), 2)
+                Assert.Equal("Sonnenaufgang:   05:48 Uhr", menue.Label3.Text)
+                Assert.Equal("Sonnenuntergang: 20:37 Uhr", menue.Label4.Text)
+
                 ' Polarkreis (67°, zone 0, longitude 0) on 20.06.2026, day 170: the sun never sets
                 menue.ComboBox1.SelectedIndex = 11
                 menue.DateTimePicker1.Value = New Date(2026, 6, 20)

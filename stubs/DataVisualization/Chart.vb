@@ -10,6 +10,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Line
     End Enum
 
+    Public Enum ChartDashStyle
+        NotSet
+        Solid
+    End Enum
+
     Public Class Chart
         Inherits Control
         Implements ISupportInitialize
@@ -18,6 +23,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Legends As New Collection(Of Legend)
         Public ReadOnly Property Series As SeriesCollection
         Public Property BorderColor As Color
+        Public Property BorderDashStyle As ChartDashStyle
 
         Public Sub New()
             Series = New SeriesCollection(Me)
@@ -37,7 +43,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             g.Clear(BackColor)
             If ChartAreas.Count > 0 Then PaintArea(g, ChartAreas(0))
             If Legends.Count > 0 AndAlso Legends(0).Position IsNot Nothing Then PaintLegend(g, Legends(0))
-            If Not BorderColor.IsEmpty Then
+            If BorderDashStyle <> ChartDashStyle.NotSet Then
                 Using pen As New Pen(BorderColor)
                     g.DrawRectangle(pen, 0, 0, Width - 1, Height - 1)
                 End Using
