@@ -11,7 +11,6 @@ Public Class Form3
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim tag As Integer
-        Dim Bogenmaß As Single = 0.25555557
 
         Dim i As Integer = 0
         tag = 0
