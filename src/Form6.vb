@@ -17,7 +17,7 @@ Public Class Form6
         beta6 = 0
         alpha6 = 0
     End Sub
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles timAnzeige.Tick
+    Private Sub timAnzeige_Tick(sender As Object, e As EventArgs) Handles timAnzeige.Tick
         Dim index As Integer = 0
         Dim anztag As Integer
         Dim Geschindigkeit As Integer
